@@ -28,6 +28,13 @@ Public Class IndentSearchResultTests
         Return rows
     End Function
 
+    ' The rendered text of the header's indent, date and outlet labels; Nothing where a label is missing.
+    Private Shared Function HeaderLabels(ByVal html As String) As String()
+        Return {"intdisplay", "datedisply", "otldisply"}.Select(
+            Function(id) Regex.Match(html, "<span id=""" & id & """>(.*?)</span>")).Select(
+            Function(m) If(m.Success, m.Groups(1).Value, Nothing)).ToArray()
+    End Function
+
     <Fact>
     Public Sub ShowsTheIndentsItemsAndTheEncodedHeader()
         Dim html = Fetch(Page & "?slno=1&inno=A%261&intdate=01/12/2026&desc=Main%20Pharmacy")
@@ -36,9 +43,7 @@ Public Class IndentSearchResultTests
             New String() {"Paracetamol 500mg Tablet", "100", "1.25", "PO-1001", "QU-501"},
             New String() {"Amoxicillin 250mg Capsule", "50", "3.40", "PO-1001", "QU-502"},
             New String() {"Normal Saline 500ml", "20", "1,234.50", "PO-1002", "QU-503"}}, ItemRows(html))
-        Assert.Contains("<span id=""intdisplay"">A&amp;1</span>", html)
-        Assert.Contains("<span id=""datedisply"">01/12/2026</span>", html)
-        Assert.Contains("<span id=""otldisply"">Main Pharmacy</span>", html)
+        Assert.Equal({"A&amp;1", "01/12/2026", "Main Pharmacy"}, HeaderLabels(html))
     End Sub
 
     <Fact>
@@ -47,9 +52,7 @@ Public Class IndentSearchResultTests
 
         Assert.Empty(ItemRows(html))
         Assert.Contains("</table>", html)
-        Assert.Contains("<span id=""intdisplay""></span>", html)
-        Assert.Contains("<span id=""datedisply""></span>", html)
-        Assert.Contains("<span id=""otldisply""></span>", html)
+        Assert.Equal({"", "", ""}, HeaderLabels(html))
     End Sub
 
     <Fact>
@@ -78,8 +81,9 @@ Public Class IndentSearchResultTests
         Assert.Contains("jquery.dataTables.min.js", head)
         Dim table = Regex.Match(html, "<table id=""tblINTWiseSearch"".*?</table>", RegexOptions.Singleline).Value
         Assert.Equal(5, Regex.Matches(table, "<th>").Count)
-        Assert.Equal(15, ItemRows(table).Count)
-        Assert.All(ItemRows(table), Sub(row) Assert.Equal(5, row.Length))
+        Dim rows = ItemRows(table)
+        Assert.Equal(15, rows.Count)
+        Assert.All(rows, Sub(row) Assert.Equal(5, row.Length))
         For Each link As Match In Regex.Matches(html, "(?:href|src)=""([^""]+)""")
             Fetch(Site & WebUtility.HtmlDecode(link.Groups(1).Value).TrimStart("."c, "/"c))
         Next
