@@ -172,10 +172,8 @@ Public Class pharmacystore_indentsearchresult_aspx
     End Function
 
     Public Sub __DataBinding__control11(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim dataBindingExpressionBuilderTarget As System.Web.UI.WebControls.Label = CType(sender, System.Web.UI.WebControls.Label)
-        Container = CType(dataBindingExpressionBuilderTarget.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
-        dataBindingExpressionBuilderTarget.Text = System.Convert.ToString(String.Format("{0:0}", Me.Eval("INN_QTY")), System.Globalization.CultureInfo.CurrentCulture)
+        dataBindingExpressionBuilderTarget.Text = String.Format("{0:0}", Me.Eval("INN_QTY"))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -190,10 +188,8 @@ Public Class pharmacystore_indentsearchresult_aspx
     End Function
 
     Public Sub __DataBinding__control12(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim Container As System.Web.UI.WebControls.RepeaterItem
         Dim dataBindingExpressionBuilderTarget As System.Web.UI.WebControls.Label = CType(sender, System.Web.UI.WebControls.Label)
-        Container = CType(dataBindingExpressionBuilderTarget.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
-        dataBindingExpressionBuilderTarget.Text = System.Convert.ToString(String.Format("{0:n2}", Me.Eval("INN_RATE")), System.Globalization.CultureInfo.CurrentCulture)
+        dataBindingExpressionBuilderTarget.Text = String.Format("{0:n2}", Me.Eval("INN_RATE"))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
