@@ -34,7 +34,7 @@ Partial Public Class PharmacyStore_IndentSearchResult
         Try
 
 
-            Dim dt As New DataTable()
+            Dim dt As DataTable
             Dim bllINTSearch As New IndentSearchBLL
 
 
